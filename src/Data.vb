@@ -114,10 +114,8 @@ Module Data
         ' FindString matches the first item that starts with the text and returns -1 when none
         ' does, which clears the selection.
         KO4Option.Combo_Type.SelectedIndex = KO4Option.Combo_Type.FindString(fType)
-        KO4Option.Combo_Type.SelectedItem = KO4Option.Combo_Type.SelectedIndex
 
         KO4Option.Combo_Size.SelectedIndex = KO4Option.Combo_Size.FindString(fSize)
-        KO4Option.Combo_Size.SelectedItem = KO4Option.Combo_Size.SelectedIndex
 
         ' "0" selects Normal (index 0), anything else selects index 1, matching how SaveSettings
         ' writes FontWeight.
@@ -171,7 +169,6 @@ Module Data
         Dim Resolution As String = ReadIni(OptionIni, "ViewPort", "Width", "") & "x" & ReadIni(OptionIni, "ViewPort", "Height", "")
 
         KO4Option.Combo_Resolution.SelectedIndex = KO4Option.Combo_Resolution.FindString(Resolution)
-        KO4Option.Combo_Resolution.SelectedItem = KO4Option.Combo_Resolution.SelectedIndex
 
         KO4Option.Bar_Range.Value = ReadIni(OptionIni, "ViewPort", "Distance", "")
         KO4Option.lbl_Range.Text = KO4Option.Bar_Range.Value
