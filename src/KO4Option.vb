@@ -82,14 +82,14 @@ Public Class KO4Option
         Try
             Dim ori As String = Application.StartupPath & "\Data\OptionPlugin\Skin\Myko\UIs_us.tbl"
             Dim dest As String = Application.StartupPath & "\Data\UIs_us.tbl"
-            ' If the copy throws, the message and the INI write are skipped, so Skin keeps its old
-            ' value.
+            ' If the copy throws, the success message and the INI write are skipped, so Skin keeps
+            ' its old value, and the error is shown instead.
             FileCopy(ori, dest)
             MsgBox("Version 1.299 MYKO Skin Enabled!", MsgBoxStyle.Information, "Information")
             ' The Myko and FireDrake skins store Skin=1; the Usko skin stores 0.
             writeIni(SoacsIni, "Server", "Skin", "1")
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
     Private Sub btn_FiredrakeSkin_Click(sender As Object, e As EventArgs) Handles btn_FiredrakeSkin.Click
@@ -100,7 +100,7 @@ Public Class KO4Option
             MsgBox("Version 1.453 FireDrake Skin Enabled!", MsgBoxStyle.Information, "Information")
             writeIni(SoacsIni, "Server", "Skin", "1")
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
@@ -111,7 +111,7 @@ Public Class KO4Option
             MsgBox("Version 1.9xx Usko Skin Enabled!", MsgBoxStyle.Information, "Information")
             writeIni(SoacsIni, "Server", "Skin", "0")
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 End Class

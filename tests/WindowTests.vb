@@ -151,7 +151,7 @@ Public Class WindowTests
             form.Button1.PerformClick()
             Assert.Equal("myko table", File.ReadAllText(Path.Combine(data, "UIs_us.tbl")))
             Assert.Equal("1", Ini("soacs.ini", "Server", "Skin"))
-            Assert.Single(Captions)
+            Assert.Equal({"Information", "Error"}, Captions)
             Close()
         Finally
             Directory.Delete(data, True)
