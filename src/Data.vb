@@ -377,6 +377,7 @@ Module Data
                  Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\Shell\Associations\UrlAssociations\http\UserChoice")
         If Not IsNothing(Key) Then
             Dim RegValue As Object = Key.GetValue("Progid")
+            Key.Close()
             If Not IsNothing(RegValue) Then
                 If RegValue.ToString.ToLower.Contains("chrome") Then
                     strApplication = "chrome.exe"
