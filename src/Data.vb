@@ -317,11 +317,13 @@ Module Data
 
         'width x height
         Dim Width As String = KO4Option.Combo_Resolution.Text
-        ' "1024x768" gives ReSoo(0) = "1024" and ReSoo(1) = "768"; text without an "x" gives one
-        ' element, so ReSoo(1) throws and the keys after it are not written.
+        ' "1024x768" gives ReSoo(0) = "1024" and ReSoo(1) = "768"; text without an "x" (no size
+        ' selected) gives one element, and Width and Height are left unchanged.
         Dim ReSoo As String() = Width.Split("x"c)
-        writeIni(OptionIni, "ViewPort", "Width", ReSoo(0))
-        writeIni(OptionIni, "ViewPort", "Height", ReSoo(1))
+        If ReSoo.Length > 1 Then
+            writeIni(OptionIni, "ViewPort", "Width", ReSoo(0))
+            writeIni(OptionIni, "ViewPort", "Height", ReSoo(1))
+        End If
 
         ' Always written as 32; no control on the form sets the color depth.
         writeIni(OptionIni, "ViewPort", "ColorDepth", "32")

@@ -71,6 +71,15 @@ Public Class WindowTests
         Assert.Equal("1024", Ini("Option.ini", "ViewPort", "Width"))
         Assert.Equal("768", Ini("Option.ini", "ViewPort", "Height"))
         Close()
+        form = Open("soacs.ini", Soacs, "Option.ini", Opt.Replace("Width=1024", "Width=800").Replace("Height=768", "Height=600"), "Server.ini", Server)
+        Assert.Equal("", form.Combo_Resolution.Text)
+        form.Check_WindowMode.Checked = False
+        form.btn_Save.PerformClick()
+        Assert.Equal({"Jallezo Drarino Options Editor"}, Captions)
+        Assert.Equal("800", Ini("Option.ini", "ViewPort", "Width"))
+        Assert.Equal("600", Ini("Option.ini", "ViewPort", "Height"))
+        Assert.Equal("0", Ini("Option.ini", "Screen", "WindowMode"))
+        Close()
     End Sub
 
     <Fact>
