@@ -93,7 +93,7 @@ Partial Class KO4Option
         Me.GroupBox15 = New System.Windows.Forms.GroupBox()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.btn_UskoSkin = New System.Windows.Forms.Button()
         Me.GroupBox1.SuspendLayout()
         Me.GroupBox8.SuspendLayout()
         Me.GroupBox6.SuspendLayout()
@@ -648,7 +648,7 @@ Partial Class KO4Option
         'GroupBox14
         '
         Me.GroupBox14.BackColor = System.Drawing.SystemColors.Control
-        Me.GroupBox14.Controls.Add(Me.Button1)
+        Me.GroupBox14.Controls.Add(Me.btn_UskoSkin)
         Me.GroupBox14.Controls.Add(Me.btn_FiredrakeSkin)
         Me.GroupBox14.Controls.Add(Me.btn_MykoSkin)
         Me.GroupBox14.Controls.Add(Me.Check_NovaRange)
@@ -900,15 +900,15 @@ Partial Class KO4Option
         Me.PictureBox1.TabIndex = 11
         Me.PictureBox1.TabStop = False
         '
-        'Button1
+        'btn_UskoSkin
         '
-        Me.Button1.ForeColor = System.Drawing.SystemColors.Highlight
-        Me.Button1.Location = New System.Drawing.Point(6, 347)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(162, 23)
-        Me.Button1.TabIndex = 33
-        Me.Button1.Text = "Ver. 1.9xx Skin"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btn_UskoSkin.ForeColor = System.Drawing.SystemColors.Highlight
+        Me.btn_UskoSkin.Location = New System.Drawing.Point(6, 347)
+        Me.btn_UskoSkin.Name = "btn_UskoSkin"
+        Me.btn_UskoSkin.Size = New System.Drawing.Size(162, 23)
+        Me.btn_UskoSkin.TabIndex = 33
+        Me.btn_UskoSkin.Text = "Ver. 1.9xx Skin"
+        Me.btn_UskoSkin.UseVisualStyleBackColor = True
         '
         'KO4Option
         '
@@ -1039,5 +1039,5 @@ Partial Class KO4Option
     Friend WithEvents Check_NovaRange As System.Windows.Forms.CheckBox
     Friend WithEvents btn_FiredrakeSkin As System.Windows.Forms.Button
     Friend WithEvents btn_MykoSkin As System.Windows.Forms.Button
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents btn_UskoSkin As System.Windows.Forms.Button
 End Class

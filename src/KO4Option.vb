@@ -35,7 +35,7 @@ Public Class KO4Option
             MsgBox("Launcher.exe not found.", MsgBoxStyle.Critical, "Error")
         End If
     End Sub
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Exit.Click
+    Private Sub btn_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Exit.Click
         Application.Exit()
     End Sub
     Private Sub Bar_CameraAngle_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles Bar_CameraAngle.Scroll
@@ -103,7 +103,7 @@ Public Class KO4Option
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub btn_UskoSkin_Click(sender As Object, e As EventArgs) Handles btn_UskoSkin.Click
         Try
             Dim ori As String = Application.StartupPath & "\Data\OptionPlugin\Skin\Usko\UIs_us.tbl"
             Dim dest As String = Application.StartupPath & "\Data\UIs_us.tbl"

@@ -157,7 +157,7 @@ Public Class WindowTests
             Assert.Equal("myko table", File.ReadAllText(Path.Combine(data, "UIs_us.tbl")))
             Assert.Equal("1", Ini("soacs.ini", "Server", "Skin"))
             Assert.Equal({"Information"}, Captions)
-            form.Button1.PerformClick()
+            form.btn_UskoSkin.PerformClick()
             Assert.Equal("myko table", File.ReadAllText(Path.Combine(data, "UIs_us.tbl")))
             Assert.Equal("1", Ini("soacs.ini", "Server", "Skin"))
             Assert.Equal({"Information", "Error"}, Captions)
