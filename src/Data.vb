@@ -174,8 +174,8 @@ Module Data
         KO4Option.lbl_Range.Text = KO4Option.Bar_Range.Value
 
         'distance sound
-        KO4Option.Bar_SoundEffect.Value = ReadIni(OptionIni, "Sound", "Distance", "")
-        KO4Option.lbl_SoundDistance.Text = KO4Option.Bar_SoundEffect.Value
+        KO4Option.Bar_SoundDistance.Value = ReadIni(OptionIni, "Sound", "Distance", "")
+        KO4Option.lbl_SoundDistance.Text = KO4Option.Bar_SoundDistance.Value
 
         If ReadIni(OptionIni, "Sound", "Bgm", "") = 1 Then
             KO4Option.Check_BackgroundMusic.Checked = True
@@ -329,7 +329,7 @@ Module Data
         writeIni(OptionIni, "ViewPort", "ColorDepth", "32")
         writeIni(OptionIni, "ViewPort", "Distance", KO4Option.Bar_Range.Value.ToString)
 
-        writeIni(OptionIni, "Sound", "Distance", KO4Option.Bar_SoundEffect.Value.ToString)
+        writeIni(OptionIni, "Sound", "Distance", KO4Option.Bar_SoundDistance.Value.ToString)
 
         If KO4Option.Check_BackgroundMusic.Checked Then
             writeIni(OptionIni, "Sound", "Bgm", "1")

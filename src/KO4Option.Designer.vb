@@ -59,7 +59,7 @@ Partial Class KO4Option
         Me.lbl_SoundDistance = New System.Windows.Forms.Label()
         Me.Label9 = New System.Windows.Forms.Label()
         Me.Label10 = New System.Windows.Forms.Label()
-        Me.Bar_SoundEffect = New System.Windows.Forms.TrackBar()
+        Me.Bar_SoundDistance = New System.Windows.Forms.TrackBar()
         Me.Check_DuplicateSound = New System.Windows.Forms.CheckBox()
         Me.Check_SoundEffects = New System.Windows.Forms.CheckBox()
         Me.Check_BackgroundMusic = New System.Windows.Forms.CheckBox()
@@ -104,7 +104,7 @@ Partial Class KO4Option
         CType(Me.Bar_CameraAngle, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox10.SuspendLayout()
         Me.GroupBox11.SuspendLayout()
-        CType(Me.Bar_SoundEffect, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Bar_SoundDistance, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox12.SuspendLayout()
         CType(Me.Bar_Effect, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox13.SuspendLayout()
@@ -463,7 +463,7 @@ Partial Class KO4Option
         Me.GroupBox11.Controls.Add(Me.lbl_SoundDistance)
         Me.GroupBox11.Controls.Add(Me.Label9)
         Me.GroupBox11.Controls.Add(Me.Label10)
-        Me.GroupBox11.Controls.Add(Me.Bar_SoundEffect)
+        Me.GroupBox11.Controls.Add(Me.Bar_SoundDistance)
         Me.GroupBox11.Controls.Add(Me.Check_DuplicateSound)
         Me.GroupBox11.Controls.Add(Me.Check_SoundEffects)
         Me.GroupBox11.Controls.Add(Me.Check_BackgroundMusic)
@@ -516,18 +516,18 @@ Partial Class KO4Option
         Me.Label10.TabIndex = 9
         Me.Label10.Text = "Minumum"
         '
-        'Bar_SoundEffect
+        'Bar_SoundDistance
         '
-        Me.Bar_SoundEffect.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.Bar_SoundEffect.LargeChange = 1
-        Me.Bar_SoundEffect.Location = New System.Drawing.Point(0, 79)
-        Me.Bar_SoundEffect.Maximum = 48
-        Me.Bar_SoundEffect.Minimum = 20
-        Me.Bar_SoundEffect.Name = "Bar_SoundEffect"
-        Me.Bar_SoundEffect.Size = New System.Drawing.Size(354, 45)
-        Me.Bar_SoundEffect.TabIndex = 8
-        Me.Bar_SoundEffect.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.Bar_SoundEffect.Value = 20
+        Me.Bar_SoundDistance.BackColor = System.Drawing.SystemColors.ControlLight
+        Me.Bar_SoundDistance.LargeChange = 1
+        Me.Bar_SoundDistance.Location = New System.Drawing.Point(0, 79)
+        Me.Bar_SoundDistance.Maximum = 48
+        Me.Bar_SoundDistance.Minimum = 20
+        Me.Bar_SoundDistance.Name = "Bar_SoundDistance"
+        Me.Bar_SoundDistance.Size = New System.Drawing.Size(354, 45)
+        Me.Bar_SoundDistance.TabIndex = 8
+        Me.Bar_SoundDistance.TickStyle = System.Windows.Forms.TickStyle.None
+        Me.Bar_SoundDistance.Value = 20
         '
         'Check_DuplicateSound
         '
@@ -956,7 +956,7 @@ Partial Class KO4Option
         Me.GroupBox10.PerformLayout()
         Me.GroupBox11.ResumeLayout(False)
         Me.GroupBox11.PerformLayout()
-        CType(Me.Bar_SoundEffect, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Bar_SoundDistance, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox12.ResumeLayout(False)
         Me.GroupBox12.PerformLayout()
         CType(Me.Bar_Effect, System.ComponentModel.ISupportInitialize).EndInit()
@@ -1004,7 +1004,7 @@ Partial Class KO4Option
     Friend WithEvents lbl_SoundDistance As System.Windows.Forms.Label
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents Label10 As System.Windows.Forms.Label
-    Friend WithEvents Bar_SoundEffect As System.Windows.Forms.TrackBar
+    Friend WithEvents Bar_SoundDistance As System.Windows.Forms.TrackBar
     Friend WithEvents Check_DuplicateSound As System.Windows.Forms.CheckBox
     Friend WithEvents Check_SoundEffects As System.Windows.Forms.CheckBox
     Friend WithEvents Check_BackgroundMusic As System.Windows.Forms.CheckBox

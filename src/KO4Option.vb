@@ -58,8 +58,8 @@ Public Class KO4Option
         lbl_Range.Text = Bar_Range.Value
     End Sub
 
-    Private Sub Bar_SoundEffect_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles Bar_SoundEffect.Scroll
-        lbl_SoundDistance.Text = Bar_SoundEffect.Value
+    Private Sub Bar_SoundDistance_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles Bar_SoundDistance.Scroll
+        lbl_SoundDistance.Text = Bar_SoundDistance.Value
     End Sub
 
     Private Sub Bar_Effect_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles Bar_Effect.Scroll

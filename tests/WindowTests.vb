@@ -98,7 +98,7 @@ Public Class WindowTests
         Dim form = OpenSaved()
         Dim wheel = GetType(Control).GetMethod("OnMouseWheel", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         For Each pair In {Tuple.Create(form.Bar_CameraAngle, form.lbl_CameraAngle), Tuple.Create(form.Bar_Range, form.lbl_Range),
-                          Tuple.Create(form.Bar_SoundEffect, form.lbl_SoundDistance), Tuple.Create(form.Bar_Effect, form.lbl_Effect)}
+                          Tuple.Create(form.Bar_SoundDistance, form.lbl_SoundDistance), Tuple.Create(form.Bar_Effect, form.lbl_Effect)}
             Dim before = pair.Item1.Value
             wheel.Invoke(pair.Item1, {New MouseEventArgs(MouseButtons.None, 0, 0, 0, 120)})
             Assert.NotEqual(before, pair.Item1.Value)
