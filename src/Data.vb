@@ -218,10 +218,10 @@ Module Data
         On Error Resume Next
         KO4Option.txt_Version.Text = ReadIni(ServerIni, "Version", "Files", "")
 
-        Dim lol As String = ReadIni(ServerIni, "Server", "IP0", "")
+        Dim ServerIp As String = ReadIni(ServerIni, "Server", "IP0", "")
         ' Any entry containing "gameserver" passes; otherwise the default is written before
         ' exiting, so the next start finds it.
-        If Not lol.Contains("gameserver") Then
+        If Not ServerIp.Contains("gameserver") Then
             writeIni(ServerIni, "Server", "IP0", "gameserver.example")
             ' Application.Exit closes the forms but returns here, so the caller's remaining code
             ' still runs.
@@ -230,21 +230,21 @@ Module Data
 
     End Sub
 
-    Public Sub Example(ByVal size As String, ByVal boldx As String, ByVal fonttype As String)
+    Public Sub Example(ByVal size As String, ByVal weight As String, ByVal fonttype As String)
         ' No error handler here: a non-numeric size throws to the caller.
         Dim fSize As Integer = CInt(size)
-        Dim fBold As FontStyle
+        Dim fStyle As FontStyle
 
         ' Only the exact text "Normal" gives a regular font, the same test SaveSettings uses for
         ' FontWeight.
-        If (boldx = "Normal") Then
-            fBold = FontStyle.Regular
+        If (weight = "Normal") Then
+            fStyle = FontStyle.Regular
         Else
-            fBold = FontStyle.Bold
+            fStyle = FontStyle.Bold
         End If
 
-        KO4Option.LabelClan.Font = New Drawing.Font(fonttype, fSize, fBold)
-        KO4Option.LabelSeekParty.Font = New Drawing.Font(fonttype, fSize, fBold)
+        KO4Option.LabelClan.Font = New Drawing.Font(fonttype, fSize, fStyle)
+        KO4Option.LabelSeekParty.Font = New Drawing.Font(fonttype, fSize, fStyle)
         ' The nick label always stays Regular, whatever weight is chosen.
         KO4Option.NickLabel.Font = New Drawing.Font(fonttype, fSize, FontStyle.Regular)
     End Sub
@@ -281,8 +281,8 @@ Module Data
         End If
 
         writeIni(SoacsIni, "Server", "CameraAngle", KO4Option.Bar_CameraAngle.Value.ToString)
-        writeIni(SoacsIni, "Server", "FontType", KO4Option.Combo_Type.Text.ToString)
-        writeIni(SoacsIni, "Server", "FontSize", KO4Option.Combo_Size.Text.ToString)
+        writeIni(SoacsIni, "Server", "FontType", KO4Option.Combo_Type.Text)
+        writeIni(SoacsIni, "Server", "FontSize", KO4Option.Combo_Size.Text)
 
         If KO4Option.Combo_Weight.Text = "Normal" Then
             writeIni(SoacsIni, "Server", "FontWeight", 0)
@@ -316,13 +316,12 @@ Module Data
         End If
 
         'width x height
-        Dim Width As String = KO4Option.Combo_Resolution.Text
-        ' "1024x768" gives ReSoo(0) = "1024" and ReSoo(1) = "768"; text without an "x" (no size
-        ' selected) gives one element, and Width and Height are left unchanged.
-        Dim ReSoo As String() = Width.Split("x"c)
-        If ReSoo.Length > 1 Then
-            writeIni(OptionIni, "ViewPort", "Width", ReSoo(0))
-            writeIni(OptionIni, "ViewPort", "Height", ReSoo(1))
+        ' "1024x768" gives WidthHeight(0) = "1024" and WidthHeight(1) = "768"; text without an "x"
+        ' (no size selected) gives one element, and Width and Height are left unchanged.
+        Dim WidthHeight As String() = KO4Option.Combo_Resolution.Text.Split("x"c)
+        If WidthHeight.Length > 1 Then
+            writeIni(OptionIni, "ViewPort", "Width", WidthHeight(0))
+            writeIni(OptionIni, "ViewPort", "Height", WidthHeight(1))
         End If
 
         ' Always written as 32; no control on the form sets the color depth.
